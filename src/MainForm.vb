@@ -188,6 +188,7 @@ Public Class MainForm
     'Decrease scan rate
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         TopMenu.StopScanning()
+        TopMenu.ScanningInterval = TopMenu.ScanningInterval + 500
         Dim myButton5 As String
         Dim myTitle5 As String
         Dim myMessage5 As MsgBoxResult
@@ -201,6 +202,10 @@ Public Class MainForm
     'Increase Scan Rate
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         TopMenu.StopScanning()
+        ' A Timer's interval must stay above zero, so the step stops at 500 ms.
+        If TopMenu.ScanningInterval > 500 Then
+            TopMenu.ScanningInterval = TopMenu.ScanningInterval - 500
+        End If
         Dim myButton6 As String
         Dim myTitle6 As String
         Dim myMessage6 As MsgBoxResult
