@@ -7,7 +7,7 @@ Public Class TopMenu
     Inherits UserControl
 
     Private WithEvents ScanTimer As New Timer()
-    Private menus() As SubMenu = {}
+    Private menus() As SubMenu
     Private menuIndex As Integer
     Private buttons() As Button        'Buttons of the entered sub-menu, or Nothing at sub-menu level
     Private buttonIndex As Integer
@@ -64,7 +64,7 @@ Public Class TopMenu
     End Sub
 
     Private Sub TopMenu_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        If e.KeyCode <> Keys.Space OrElse Not ScanTimer.Enabled Then Return
+        If e.KeyCode <> Keys.Space Then Return
         If buttons Is Nothing Then
             buttons = menus(menuIndex).Controls.OfType(Of Button)().OrderBy(Function(b) b.TabIndex).ToArray()
             buttonIndex = 0
