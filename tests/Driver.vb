@@ -36,10 +36,7 @@ Public MustInherit Class Driver
     'Waits for the highlight to move and returns where it went
     Protected Shared Function NextLit(form As Form) As Control
         Dim before = Lit(form)
-        Dim clock = Diagnostics.Stopwatch.StartNew()
-        Do While Lit(form) Is before AndAlso clock.ElapsedMilliseconds < 3000
-            Pump(5)
-        Loop
+        WaitUntil(Function() Lit(form) IsNot before, "the highlight never moved from " & before.Name)
         Return Lit(form)
     End Function
 
@@ -52,16 +49,16 @@ Public MustInherit Class Driver
     Protected Shared Sub Choose(button As Button)
         Dim form = button.FindForm()
         Dim menu = form.Controls.OfType(Of TopMenu)().Single()
-        WaitFor(form, button.Parent)
+        WaitUntil(Function() Lit(form) Is button.Parent, "never highlighted: " & button.Parent.Name)
         PressSpace(menu)
-        WaitFor(form, button)
+        WaitUntil(Function() Lit(form) Is button, "never highlighted: " & button.Name)
         PressSpace(menu)
     End Sub
 
-    Private Shared Sub WaitFor(form As Form, item As Control)
+    Private Shared Sub WaitUntil(done As Func(Of Boolean), failure As String)
         Dim clock = Diagnostics.Stopwatch.StartNew()
-        Do While Lit(form) IsNot item
-            Assert.True(clock.ElapsedMilliseconds < 10000, "never highlighted: " & item.Name)
+        Do Until done()
+            Assert.True(clock.ElapsedMilliseconds < 10000, failure)
             Pump(5)
         Loop
     End Sub
