@@ -58,7 +58,7 @@ AudioPlayMode.Background)
         TopMenu1.StopScanning()
         Label1.Text = ("Currently playing: Hotline Bling")
 
-        My.Computer.Audio.Play(My.Resources.song,
+        My.Computer.Audio.Play(My.Resources.hotline_bling,
 AudioPlayMode.Background)
         TopMenu1.ResumeScanning()
     End Sub

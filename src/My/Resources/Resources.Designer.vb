@@ -206,6 +206,15 @@ Namespace My.Resources
         End Property
         
         '''<summary>
+        '''  Looks up a localized resource of type System.IO.UnmanagedMemoryStream similar to System.IO.MemoryStream.
+        '''</summary>
+        Friend ReadOnly Property hotline_bling() As System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("hotline_bling", resourceCulture)
+            End Get
+        End Property
+        
+        '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
         Friend ReadOnly Property iPad_Pro() As System.Drawing.Bitmap
