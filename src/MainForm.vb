@@ -22,10 +22,10 @@ Public Class MainForm
         TopMenu.StartScanning()
 
         'Declare and assign the delay in minutes
-        Dim LRand = 0.03
+        Dim delayMinutes = 0.03
 
         'Integrate declared and assigned variable into Interval property
-        Timer1.Interval = LRand * 60000
+        Timer1.Interval = delayMinutes * 60000
 
         'Start timer
         Timer1.Start()
