@@ -48,15 +48,9 @@ Public Class MainForm
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TopMenu.StopScanning()
 
-        Dim myButton1 As String
-        Dim myTitle1 As String
-        Dim myMessage1 As MsgBoxResult
-
-        myButton1 = "Navigating to: Building Front Door. Door will open automatically!"      'Standard (OK) button message box
-        myTitle1 = "Building front door"                                                     'Title appears as building front door
         ' MsgBox is modal, so this line blocks until the user dismisses the box and scanning stays
         ' stopped for as long as it is shown.
-        myMessage1 = MsgBox(myButton1, MsgBoxStyle.OkOnly, myTitle1)                         'Calls message box
+        MsgBox("Navigating to: Building Front Door. Door will open automatically!", MsgBoxStyle.OkOnly, "Building front door")
 
         ' This runs only after the box is closed, so the highlight picks up again just once the
         ' message has been read.
@@ -67,13 +61,7 @@ Public Class MainForm
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         TopMenu.StopScanning()
 
-        Dim myButton3 As String
-        Dim myTitle3 As String
-        Dim myMessage3 As MsgBoxResult
-
-        myButton3 = "Navigating to: Apartment Front Door. Door will open automatically!"     'Standard (OK) button message box
-        myTitle3 = "Apartment front door"                                                    'Title appears as apartment front door.
-        myMessage3 = MsgBox(myButton3, MsgBoxStyle.OkOnly, myTitle3)                         'Call message box.
+        MsgBox("Navigating to: Apartment Front Door. Door will open automatically!", MsgBoxStyle.OkOnly, "Apartment front door")
 
         TopMenu.ResumeScanning()
     End Sub
@@ -82,13 +70,7 @@ Public Class MainForm
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         TopMenu.StopScanning()
 
-        Dim buttonPressed As String
-        Dim titleofMessage As String
-        Dim messageTitle As MsgBoxResult
-
-        buttonPressed = "Navigating to: Washroom. Door will open automatically!"             'Standard (OK) button message box
-        titleofMessage = "Washroom door"                                                     'Title appears as washroom door.
-        messageTitle = MsgBox(buttonPressed, MsgBoxStyle.OkOnly, titleofMessage)             'Call message box.
+        MsgBox("Navigating to: Washroom. Door will open automatically!", MsgBoxStyle.OkOnly, "Washroom door")
 
         TopMenu.ResumeScanning()
     End Sub
@@ -97,13 +79,7 @@ Public Class MainForm
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         TopMenu.StopScanning()
 
-        Dim pressButton As String
-        Dim titleMessage As String
-        Dim resultMessage As MsgBoxResult
-
-        pressButton = "Navigating to: Bedroom Door. Door will open automatically!"           'Standard (OK) button message box
-        titleMessage = "Bedroom door"                                                        'Title appears as bedroom door.
-        resultMessage = MsgBox(pressButton, MsgBoxStyle.OkOnly, titleMessage)                'Call message box.
+        MsgBox("Navigating to: Bedroom Door. Door will open automatically!", MsgBoxStyle.OkOnly, "Bedroom door")
 
         TopMenu.ResumeScanning()
     End Sub
@@ -169,13 +145,7 @@ Public Class MainForm
     'Future functionality - Display a message box to notify the user
     Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
         TopMenu.StopScanning()
-        Dim myButton4 As String
-        Dim myTitle4 As String
-        Dim myMessage4 As MsgBoxResult
-
-        myButton4 = "Future entertainment functionality will be available soon!"            'Information button message box
-        myTitle4 = "Entertainment"                                                          'Title appears as entertainment
-        myMessage4 = MsgBox(myButton4, MsgBoxStyle.Information, myTitle4)                   'Call message box
+        MsgBox("Future entertainment functionality will be available soon!", MsgBoxStyle.Information, "Entertainment")
         TopMenu.ResumeScanning()
     End Sub
 
@@ -189,13 +159,7 @@ Public Class MainForm
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         TopMenu.StopScanning()
         TopMenu.ScanningInterval = TopMenu.ScanningInterval + 500
-        Dim myButton5 As String
-        Dim myTitle5 As String
-        Dim myMessage5 As MsgBoxResult
-
-        myButton5 = "Scanning rate has been decreased!"                              'Standard (OK) button message box
-        myTitle5 = "Scanning rate configuration"                                     'Title appears as scanning rate configuration
-        myMessage5 = MsgBox(myButton5, MsgBoxStyle.OkOnly, myTitle5)                 'Call message box
+        MsgBox("Scanning rate has been decreased!", MsgBoxStyle.OkOnly, "Scanning rate configuration")
         TopMenu.ResumeScanning()
     End Sub
 
@@ -206,52 +170,28 @@ Public Class MainForm
         If TopMenu.ScanningInterval > 500 Then
             TopMenu.ScanningInterval = TopMenu.ScanningInterval - 500
         End If
-        Dim myButton6 As String
-        Dim myTitle6 As String
-        Dim myMessage6 As MsgBoxResult
-
-        myButton6 = "Scanning rate has been increased!"                               'Standard (OK) button message box
-        myTitle6 = "Scanning rate configuration"                                      'Title appears as scanning rate configuration
-        myMessage6 = MsgBox(myButton6, MsgBoxStyle.OkOnly, myTitle6)                  'Call message box
+        MsgBox("Scanning rate has been increased!", MsgBoxStyle.OkOnly, "Scanning rate configuration")
         TopMenu.ResumeScanning()
     End Sub
 
     'Future functionality - Display a message box to notify the user
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         TopMenu.StopScanning()
-        Dim myButton7 As String
-        Dim myTitle7 As String
-        Dim myMessage7 As MsgBoxResult
-
-        myButton7 = "Movie functionality coming soon!"                                  'Information button message box
-        myTitle7 = "General"                                                            'Title appears as General
-        myMessage7 = MsgBox(myButton7, MsgBoxStyle.Information, myTitle7)               'Call Message box
+        MsgBox("Movie functionality coming soon!", MsgBoxStyle.Information, "General")
         TopMenu.ResumeScanning()
     End Sub
 
     'Future functionality - Display a message box to notify the user
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         TopMenu.StopScanning()
-        Dim myButton8 As String
-        Dim myTitle8 As String
-        Dim myMessage8 As MsgBoxResult
-
-        myButton8 = "Configuration functionality coming soon!"                          'Information button message box
-        myTitle8 = "General"                                                            'Title appears as General
-        myMessage8 = MsgBox(myButton8, MsgBoxStyle.Information, myTitle8)               'Call Message box
+        MsgBox("Configuration functionality coming soon!", MsgBoxStyle.Information, "General")
         TopMenu.ResumeScanning()
     End Sub
 
     'Future functionality - Display a message box to notify the user
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         TopMenu.StopScanning()
-        Dim myButton9 As String
-        Dim myTitle9 As String
-        Dim myMessage9 As MsgBoxResult
-
-        myButton9 = "Dialing functionality coming soon!"                                 'Information button message box
-        myTitle9 = "General"                                                             'Title appears as General
-        myMessage9 = MsgBox(myButton9, MsgBoxStyle.Information, myTitle9)                'Call message box
+        MsgBox("Dialing functionality coming soon!", MsgBoxStyle.Information, "General")
         TopMenu.ResumeScanning()
     End Sub
 
